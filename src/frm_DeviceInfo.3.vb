@@ -5,14 +5,14 @@ Partial Public Class frm_DeviceInfo
     ''' <summary>
     ''' Fills Dgv_Account with one row per account line. adb.exe is started directly here, so the
     ''' whole argument string goes to the phone's shell, and grep runs there to keep only lines
-    ''' containing "name=". Rows are appended and the grid is never cleared first, so a second call
-    ''' lists each account again.
+    ''' containing "name=". The grid is cleared first, so a second call lists each account once.
     ''' </summary>
     Public Sub AccInfo()
         Dim argss As String = "shell dumpsys account | grep name="
         Dim get_info As New Process
         Dim Reader_Attach As New System.Windows.Forms.TextBox
         Try
+            Dgv_Account.Rows.Clear()
             Reader_Attach.WordWrap = False
             get_info.StartInfo.CreateNoWindow = True
             get_info.StartInfo.UseShellExecute = False
@@ -87,8 +87,8 @@ Partial Public Class frm_DeviceInfo
         get_info.StandardInput.Close()
         ' Only the first output line is kept. findstr matches substrings, so a key that is part of
         ' a longer key yields whichever matching line comes first. With no match, ReadLine returns
-        ' Nothing and the Contains call below throws NullReferenceException.
-        result = get_info.StandardOutput.ReadLine
+        ' Nothing and result is left empty.
+        result = If(get_info.StandardOutput.ReadLine, "")
         get_info.Close()
         get_info.Dispose()
 
@@ -109,7 +109,7 @@ Partial Public Class frm_DeviceInfo
             Dim rr As String = result.Substring(result.IndexOf("=")).Trim.Replace("=", "")
             ' When a "(" is present, the text from "(" onward is dropped before the "=" cut. For
             ' example, "mLastWakeTime=123 (45 ms ago)" gives "123".
-            If result.Contains("(") Then rr = result.Substring(0, result.IndexOf("(")).Trim.Substring(result.IndexOf("=")).Trim.Replace("=", "")
+            If result.Contains("(") Then rr = result.Substring(0, result.IndexOf("(")).Substring(result.IndexOf("=")).Trim.Replace("=", "")
             result = rr
         End If
     End Sub

@@ -28,7 +28,7 @@ Partial Public Class frm_DeviceInfo
         ' Any TextBox still empty after the queries gets a placeholder and is disabled. In VB,
         ' comparing a String to Nothing is also true for "", so empty output counts as missing.
         ' Nothing in this method re-enables a box.
-        For Each txt As Control In Tab_DeviceInfo_Overview.Controls
+        For Each txt As Control In Tab_Overview.Controls
             If TypeOf txt Is TextBox Then
                 If txt.Text = Nothing Then
                     txt.Text = "Not Available"
@@ -311,7 +311,7 @@ Partial Public Class frm_DeviceInfo
     ''' <summary>
     ''' Gives control back to frm_Main when this window closes.
     ''' </summary>
-    Private Sub frm_DeviceInfo_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frm_DeviceInfo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         frm_Main.Enabled = True
         Me.Dispose()
         GC.SuppressFinalize(Me)
@@ -322,7 +322,7 @@ Partial Public Class frm_DeviceInfo
     ''' Each loader starts on a thread-pool thread through BeginInvoke. They run at the same time,
     ''' finish in no fixed order, and Load returns without waiting for any of them.
     ''' </summary>
-    Private Sub frm_DeviceInfo_Load(sender As Object, e As EventArgs)
+    Private Sub frm_DeviceInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim Task1 = New Action(AddressOf DeviceOverview)
         Task1.BeginInvoke(Nothing, Nothing)
 

@@ -103,6 +103,6 @@ Partial Public Class frm_DeviceInfo
     Friend WithEvents List_SDKFeatures As ListBox
 
     ' Global
-    Dim Quot As String
+    Dim Quot As String = Chr(34)
 
 End Class
