@@ -1,0 +1,56 @@
+Public Class RomDumperTests
+    Private dumper As frm_ROMDumper
+
+    Private Function Open(phone As String) As frm_ROMDumper
+        Environment.SetEnvironmentVariable("ADB_DEVICE", phone)
+        MainForm().btn_ROMDumper.PerformClick()
+        dumper = Forms.frm_ROMDumper
+        Return dumper
+    End Function
+
+    <TearDown>
+    Public Sub CloseAndResetPhone()
+        If Not dumper.IsDisposed Then dumper.Close()
+        Environment.SetEnvironmentVariable("ADB_DEVICE", Nothing)
+    End Sub
+
+    <Test>
+    Public Sub RootedPhoneListsPartitionsAndStorages()
+        Dim d = Open(Nothing)
+        Assert.IsFalse(Forms.frm_Main.Enabled)
+        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1))
+        Assert.AreEqual("[YES]", d.tssRootStatus.Text)
+        Assert.AreEqual(Color.Green, d.tssRootStatus.ForeColor)
+        Assert.AreEqual("msm_sdcc.1", d.tssDir.Text)
+        CollectionAssert.AreEqual({"boot -> /dev/block/mmcblk0p20", "recovery -> /dev/block/mmcblk0p21"}, d.lbxPartition.Items)
+        CollectionAssert.AreEqual({"emulated", "sdcard0"}, d.cbxStorage.Items)
+        Assert.AreEqual("IMG", d.cbxConverted.Text)
+        Assert.IsTrue(d.gbxDumperOptions.Enabled)
+        d.Close()
+        Assert.IsTrue(Forms.frm_Main.Enabled)
+    End Sub
+
+    <Test>
+    Public Sub DumpCopiesThePartitionToThePC()
+        Dim phone As String = CopyDevice()
+        Dim d = Open(phone)
+        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1 AndAlso d.tssTime.Text.StartsWith("[")))
+        d.lbxPartition.SelectedIndex = 0
+        Dim target As String = IO.Path.Combine(CopyDevice(), "boot.img")
+        d.txtPCPath.Text = target
+        d.cmdDump.Enabled = True
+        Assert.AreEqual("Dumping boot.img done", CloseMessageBox(AddressOf d.cmdDump.PerformClick))
+        CollectionAssert.AreEqual(IO.File.ReadAllBytes(phone & "/dev/block/mmcblk0p20"), IO.File.ReadAllBytes(target))
+        Assert.IsFalse(IO.File.Exists(phone & "/storage/sdcard0/boot.img"))
+        StringAssert.IsMatch("\[[^\]]+\] Dumping partition into PC\.\.\.", Forms.frm_Main.txt_Logs.Text)
+        StringAssert.Contains("/storage/sdcard0/boot.img: 1 file pulled.", Forms.frm_Main.txt_Logs.Text)
+    End Sub
+
+    <Test>
+    Public Sub PhoneWithoutSuIsNotRooted()
+        Dim d = Open(CopyDevice("/system/xbin/su"))
+        Assert.IsTrue(WaitFor(Function() d.tssRootStatus.Text = "[NO]" AndAlso d.tssRootStatus.ForeColor = Color.Red))
+        Assert.IsFalse(d.gbxDumperOptions.Enabled)
+        Assert.IsFalse(d.cmdDump.Enabled)
+    End Sub
+End Class
