@@ -230,6 +230,12 @@ Public Class frm_buildprop_tweaks
                 final_text.AppendText("ro.kernel.checkjni=0" & line_sep)
                 final_text.AppendText(line_sep)
             End If
+            '!-Disable Scrolling Cache-!
+            If lb.GetItemCheckState(26) = CheckState.Checked Then
+                final_text.AppendText("#Disable Scrolling Cache" & line_sep)
+                final_text.AppendText("persist.sys.scrollingcache=3" & line_sep)
+                final_text.AppendText(line_sep)
+            End If
             '!-Disable Strict Mode-!
             If lb.GetItemCheckState(27) = CheckState.Checked Then
                 final_text.AppendText("#Disable Strict Mode" & line_sep)
