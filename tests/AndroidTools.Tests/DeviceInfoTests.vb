@@ -18,9 +18,13 @@ Public Class DeviceInfoTests
         Return box.Text <> "Loading"
     End Function
 
+    ''' <summary>The box that each text loader fills last.</summary>
+    Private Function LastBoxes() As TextBox()
+        Return {info.txt_VmallocChunk, info.txt_batt_tech, info.txt_pwr_mHoldingDisplaySuspendBlocker, info.txt_pwr_mScreenBrightnessSettingDefault}
+    End Function
+
     Private Function AllLoaded() As Boolean
-        Return info.txt_ow_custominver.Text = "Not Available" AndAlso Done(info.txt_VmallocChunk) AndAlso Done(info.txt_batt_tech) AndAlso
-            Done(info.txt_pwr_mHoldingDisplaySuspendBlocker) AndAlso Done(info.txt_pwr_mScreenBrightnessSettingDefault) AndAlso
+        Return info.txt_ow_custominver.Text = "Not Available" AndAlso LastBoxes().All(AddressOf Done) AndAlso
             info.cobo_packageactive.Enabled AndAlso info.cobo_packageactive.Items.Count = 3 AndAlso
             info.Dgv_Account.RowCount = 2 AndAlso info.Dgv_Account.Rows(0).Cells(0).Value <> "sentinel"
     End Function
@@ -112,14 +116,12 @@ Public Class DeviceInfoTests
 
     <Test, Order(7)>
     Public Sub AccountsAreListedOnceAfterRefresh()
-        Assert.IsTrue(WaitFor(Function() info.Dgv_Account.RowCount = 2))
-        Application.DoEvents()
+        Assert.IsTrue(WaitFor(AddressOf AllLoaded))
         Dim rows = info.Dgv_Account.Rows
         Assert.AreEqual(2, rows.Count)
         Assert.AreEqual({"jane.doe@gmail.com", "com.google", "work", "com.android.exchange"},
                         {rows(0).Cells(0).Value, rows(0).Cells(1).Value.Trim, rows(1).Cells(0).Value, rows(1).Cells(1).Value.Trim})
-        Assert.IsTrue(WaitFor(AddressOf AllLoaded))
-        For Each box In {info.txt_VmallocChunk, info.txt_batt_tech, info.txt_pwr_mHoldingDisplaySuspendBlocker, info.txt_pwr_mScreenBrightnessSettingDefault}
+        For Each box In LastBoxes()
             box.Text = "Loading"
         Next
         info.txt_ow_custominver.Text = "Loading"

@@ -34,7 +34,8 @@ Public Class RomDumperTests
     Public Sub DumpCopiesThePartitionToThePC()
         Dim phone As String = CopyDevice()
         Dim d = Open(phone)
-        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1 AndAlso d.tssTime.Text.StartsWith("[")))
+        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1))
+        Assert.IsTrue(WaitFor(Function() d.tssTime.Text.StartsWith("["), pump:=True))
         d.lbxPartition.SelectedIndex = 0
         Dim target As String = IO.Path.Combine(CopyDevice(), "boot.img")
         d.txtPCPath.Text = target

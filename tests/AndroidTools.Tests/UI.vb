@@ -1,8 +1,8 @@
 Imports System.Threading
 
 ''' <summary>
-''' Drives the program's windows as a person would: pumps the message loop while waiting, and
-''' closes the modal message boxes that the program shows.
+''' Drives the program's windows as a person would: waits for them, and closes the modal message
+''' boxes that the program shows.
 ''' </summary>
 Module UI
     Public ReadOnly Property Forms As Android_Tools.My.MyProject.MyForms
@@ -17,12 +17,16 @@ Module UI
         Return Forms.frm_Main
     End Function
 
-    Public Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 60) As Boolean
+    ''' <summary>
+    ''' Pumps messages only when asked: the program's loaders touch controls from pool threads, and
+    ''' under Mono a paint on this thread meanwhile can deadlock with them on the X display.
+    ''' </summary>
+    Public Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 60, Optional pump As Boolean = False) As Boolean
         Dim until As Date = Date.Now.AddSeconds(seconds)
         While Date.Now < until
-            Application.DoEvents()
             If done() Then Return True
             Thread.Sleep(20)
+            If pump Then Application.DoEvents()
         End While
         Return False
     End Function
