@@ -319,46 +319,46 @@ Partial Public Class frm_DeviceInfo
 
 
     ''' <summary>
-    ''' Each loader starts on a thread-pool thread through BeginInvoke. They run at the same time,
-    ''' finish in no fixed order, and Load returns without waiting for any of them.
+    ''' Each loader is queued on the form's own thread through BeginInvoke. They run one after
+    ''' another once Load returns, and Load does not wait for any of them.
     ''' </summary>
     Private Sub frm_DeviceInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim Task1 = New Action(AddressOf DeviceOverview)
-        Task1.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task1)
 
         Dim Task2 = New Action(AddressOf hardwareFeatures)
-        Task2.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task2)
 
         Dim Task3 = New Action(AddressOf SoftwareFeatures)
-        Task3.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task3)
 
         Dim Task4 = New Action(AddressOf SDKFeatures)
-        Task4.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task4)
 
 
         Dim Task5 = New Action(AddressOf PlatformFeatures)
-        Task5.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task5)
 
         Dim Task6 = New Action(AddressOf GoogleFeatures)
-        Task6.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task6)
 
         Dim Task7 = New Action(AddressOf MemInfo)
-        Task7.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task7)
 
         Dim Task8 = New Action(AddressOf BatteryInfo)
-        Task8.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task8)
 
         Dim Task9 = New Action(AddressOf PackagesList)
-        Task9.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task9)
 
         Dim Task10 = New Action(AddressOf PowerInfoManagerState)
-        Task10.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task10)
 
         Dim Task11 = New Action(AddressOf PowerInfoSettConf)
-        Task11.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task11)
 
         Dim Task12 = New Action(AddressOf AccInfo)
-        Task12.BeginInvoke(Nothing, Nothing)
+        Me.BeginInvoke(Task12)
 
 
     End Sub
@@ -390,25 +390,25 @@ Partial Public Class frm_DeviceInfo
             MsgBox("Please connect your device", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error")
         Else
             Dim Task1 = New Action(AddressOf DeviceOverview)
-            Task1.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task1)
 
             Dim Task2 = New Action(AddressOf MemInfo)
-            Task2.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task2)
 
             Dim Task3 = New Action(AddressOf BatteryInfo)
-            Task3.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task3)
 
             Dim Task4 = New Action(AddressOf PackagesList)
-            Task4.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task4)
 
             Dim Task5 = New Action(AddressOf PowerInfoManagerState)
-            Task5.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task5)
 
             Dim Task6 = New Action(AddressOf PowerInfoSettConf)
-            Task6.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task6)
 
             Dim Task7 = New Action(AddressOf AccInfo)
-            Task7.BeginInvoke(Nothing, Nothing)
+            Me.BeginInvoke(Task7)
         End If
 
 

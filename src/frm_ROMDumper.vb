@@ -23,13 +23,13 @@ Public Class frm_ROMDumper
         While Not adb.StandardOutput.EndOfStream
             line = adb.StandardOutput.ReadLine()
             ' tssTime.Text carries the "[time] " prefix kept current by tmrTime.
-            fm.txt_Logs.AppendText(Me.tssTime.Text & line & Environment.NewLine)
+            fm.Invoke(Sub() fm.txt_Logs.AppendText(Me.tssTime.Text & line & Environment.NewLine))
             lineCount += 1
         End While
         errorMessage = Nothing
         errorMessage = adb.StandardError.ReadToEnd()
         ' Stderr is read only after stdout reaches its end, and is logged even when empty.
-        fm.txt_Logs.AppendText(errorMessage & Environment.NewLine)
+        fm.Invoke(Sub() fm.txt_Logs.AppendText(errorMessage & Environment.NewLine))
         Try
             If Not (adb.HasExited) Then
                 adb.Close()
@@ -188,7 +188,8 @@ Public Class frm_ROMDumper
         Me.cbxStorage.SelectedIndex = 1
     End Sub
     ''' <summary>
-    ''' Runs on a pool thread through BeginInvoke and touches controls directly. This relies on
+    ''' Runs on a pool thread through BeginInvoke. It writes the main form's log on that form's
+    ''' thread through Invoke and touches its own controls directly, which relies on
     ''' CheckForIllegalCrossThreadCalls being False. The steps must stay in order: dd, then pull,
     ''' then rm.
     ''' </summary>
@@ -223,22 +224,22 @@ Public Class frm_ROMDumper
                 ' With Nothing here the file names get no extension, only the partition name.
                 Ext = Nothing
         End Select
-        Me.fm.txt_Logs.AppendText(tssTime.Text & "Converting selected partition into flashable file..." & Environment.NewLine)
+        Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Converting selected partition into flashable file..." & Environment.NewLine))
         ' For example "shell su -c dd if=/dev/block/mmcblk0p20 of=/storage/<storage>/boot.img".
         ' The temp copy is made on the phone before it is pulled.
         GlobalCommand(Cmd & split(2) & [of] & tempDir & split(0) & Ext)
         '
         '~~~ Part 2
         '
-        Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping partition into PC..." & Environment.NewLine)
+        Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping partition into PC..." & Environment.NewLine))
         ' Both paths are quoted so a PC path with spaces stays one argument.
         GlobalCommand("pull " & """" & tempDir & split(0) & Ext & """" & " " & """" & txtPCPath.Text & """")
         '
         '~~~ Part 3
         '
-        Me.fm.txt_Logs.AppendText(tssTime.Text & "Removing temp file...")
+        Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Removing temp file..."))
         GlobalCommand(delCmd & tempDir & split(0) & Ext)
-        Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping done..." & Environment.NewLine)
+        Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping done..." & Environment.NewLine))
         Me.cmdDump.Enabled = True
         Me.gbxDumperOptions.Enabled = True
         Me.lbxPartition.Enabled = True

@@ -125,7 +125,8 @@ Public Class DeviceInfoTests
             box.Text = "Loading"
         Next
         info.txt_ow_custominver.Text = "Loading"
-        info.cobo_packageactive.Items.Clear()
+        info.cobo_packageactive.Items.Add("com.example.gone")
+        info.cobo_packageactive.SelectedItem = "com.android.settings"
         rows.Insert(0, "sentinel", "x")
         info.btn_refresh.PerformClick()
         Assert.IsTrue(WaitFor(AddressOf AllLoaded))

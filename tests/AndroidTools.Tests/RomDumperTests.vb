@@ -31,20 +31,23 @@ Public Class RomDumperTests
     End Sub
 
     <Test>
-    Public Sub DumpCopiesThePartitionToThePC()
+    Public Sub TwoDumpsInARowCopyThePartitionsToThePC()
         Dim phone As String = CopyDevice()
         Dim d = Open(phone)
-        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1))
-        Assert.IsTrue(WaitFor(Function() d.tssTime.Text.StartsWith("["), pump:=True))
-        d.lbxPartition.SelectedIndex = 0
-        Dim target As String = IO.Path.Combine(CopyDevice(), "boot.img")
-        d.txtPCPath.Text = target
-        d.cmdDump.Enabled = True
-        Assert.AreEqual("Dumping boot.img done", CloseMessageBox(AddressOf d.cmdDump.PerformClick))
-        CollectionAssert.AreEqual(IO.File.ReadAllBytes(phone & "/dev/block/mmcblk0p20"), IO.File.ReadAllBytes(target))
-        Assert.IsFalse(IO.File.Exists(phone & "/storage/sdcard0/boot.img"))
+        Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1 AndAlso d.tssTime.Text.StartsWith("[")))
+        Dim pc As String = CopyDevice()
+        Dim names = {"boot", "recovery"}, blocks = {"mmcblk0p20", "mmcblk0p21"}
+        For i As Integer = 0 To 1
+            d.lbxPartition.SelectedIndex = i
+            Dim target As String = IO.Path.Combine(pc, names(i) & ".img")
+            d.txtPCPath.Text = target
+            d.cmdDump.Enabled = True
+            Assert.AreEqual("Dumping " & names(i) & ".img done", CloseMessageBox(AddressOf d.cmdDump.PerformClick))
+            CollectionAssert.AreEqual(IO.File.ReadAllBytes(phone & "/dev/block/" & blocks(i)), IO.File.ReadAllBytes(target))
+            Assert.IsFalse(IO.File.Exists(phone & "/storage/sdcard0/" & names(i) & ".img"))
+            StringAssert.Contains("/storage/sdcard0/" & names(i) & ".img: 1 file pulled.", Forms.frm_Main.txt_Logs.Text)
+        Next
         StringAssert.IsMatch("\[[^\]]+\] Dumping partition into PC\.\.\.", Forms.frm_Main.txt_Logs.Text)
-        StringAssert.Contains("/storage/sdcard0/boot.img: 1 file pulled.", Forms.frm_Main.txt_Logs.Text)
     End Sub
 
     <Test>

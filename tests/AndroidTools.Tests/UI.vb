@@ -17,16 +17,13 @@ Module UI
         Return Forms.frm_Main
     End Function
 
-    ''' <summary>
-    ''' Pumps messages only when asked: the program's loaders touch controls from pool threads, and
-    ''' under Mono a paint on this thread meanwhile can deadlock with them on the X display.
-    ''' </summary>
-    Public Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 60, Optional pump As Boolean = False) As Boolean
+    ''' <summary>Pumps messages while it waits, as the program's message loop does.</summary>
+    Public Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 60) As Boolean
         Dim until As Date = Date.Now.AddSeconds(seconds)
         While Date.Now < until
             If done() Then Return True
             Thread.Sleep(20)
-            If pump Then Application.DoEvents()
+            Application.DoEvents()
         End While
         Return False
     End Function
