@@ -25,8 +25,8 @@ Module CustomFont
             _pfc = New PrivateFontCollection()
             Dim fontMemPointer As System.IntPtr = Marshal.AllocCoTaskMem(My.Resources.SF_New_Republic.Length)
             Marshal.Copy(My.Resources.SF_New_Republic, 0, fontMemPointer, My.Resources.SF_New_Republic.Length)
+            ' The memory is not freed: the collection keeps reading the font from it.
             _pfc.AddMemoryFont(fontMemPointer, My.Resources.SF_New_Republic.Length)
-            Marshal.FreeCoTaskMem(fontMemPointer)
         Catch ex As Exception
         End Try
     End Sub

@@ -21,6 +21,8 @@ Partial Public Class frm_DeviceInfo
         proc.StartInfo.RedirectStandardInput = True
         proc.StartInfo.RedirectStandardError = True
         proc.Start()
+        ' Error text is drained in the background, so a full error pipe cannot stall the child.
+        proc.BeginErrorReadLine()
         proc.StandardInput.WriteLine(args)
         ' Closing input signals end of input, so the child process does not wait for more.
         proc.StandardInput.Close()

@@ -27,12 +27,14 @@ Partial Public Class frm_DeviceInfo
 
         ' Any TextBox still empty after the queries gets a placeholder and is disabled. In VB,
         ' comparing a String to Nothing is also true for "", so empty output counts as missing.
-        ' Nothing in this method re-enables a box.
+        ' A box that has a value again, for example after Refresh, is enabled again.
         For Each txt As Control In Tab_Overview.Controls
             If TypeOf txt Is TextBox Then
                 If txt.Text = Nothing Then
                     txt.Text = "Not Available"
                     txt.Enabled = False
+                Else
+                    txt.Enabled = True
                 End If
             End If
         Next

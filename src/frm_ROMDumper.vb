@@ -31,10 +31,8 @@ Public Class frm_ROMDumper
         ' Stderr is read only after stdout reaches its end, and is logged even when empty.
         fm.Invoke(Sub() fm.txt_Logs.AppendText(errorMessage & Environment.NewLine))
         Try
-            If Not (adb.HasExited) Then
-                adb.Close()
-                adb.Dispose()
-            End If
+            adb.Close()
+            adb.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -58,9 +56,9 @@ Public Class frm_ROMDumper
             adb.Close()
             adb.Dispose()
         End Try
-        ' Only the first output line is tested. Any first line without "denied" or "not found"
-        ' counts as rooted.
-        If tssRootStatus.Text.Contains("denied") Or tssRootStatus.Text.Contains("not found") Then
+        ' Only the first output line is tested. An empty one (the error went to stderr, or no
+        ' device) or one with "denied" or "not found" counts as not rooted.
+        If tssRootStatus.Text = "" OrElse (tssRootStatus.Text.Contains("denied") Or tssRootStatus.Text.Contains("not found")) Then
             tssRootStatus.Text = "[NO]"
             tssRootStatus.ForeColor = Color.Red
             Me.gbxDumperOptions.Enabled = False
@@ -183,13 +181,12 @@ Public Class frm_ROMDumper
             MessageBox.Show(ex.Message)
         End Try
         Me.cbxConverted.SelectedIndex = 0
-        ' Picks the second storage entry, so /storage must have listed at least two names or the
-        ' setter throws.
-        Me.cbxStorage.SelectedIndex = 1
+        ' Picks the second storage entry, or the only one, or none when /storage listed nothing.
+        Me.cbxStorage.SelectedIndex = Math.Min(1, Me.cbxStorage.Items.Count - 1)
     End Sub
     ''' <summary>
-    ''' Runs on a pool thread through BeginInvoke. It writes the main form's log on that form's
-    ''' thread through Invoke and touches its own controls directly, which relies on
+    ''' Runs on a pool thread through BeginInvoke. It writes the main form's log and its own
+    ''' controls on their thread through Invoke, and reads its controls directly, which relies on
     ''' CheckForIllegalCrossThreadCalls being False. The steps must stay in order: dd, then pull,
     ''' then rm.
     ''' </summary>
@@ -197,10 +194,10 @@ Public Class frm_ROMDumper
         ' Deleting the old PC file first means a file at this path afterwards can only have come
         ' from this pull.
         If File.Exists(Me.txtPCPath.Text) Then File.Delete(txtPCPath.Text)
-        Me.cmdDump.Enabled = False
-        Me.gbxDumperOptions.Enabled = False
-        Me.lbxPartition.Enabled = False
-        Me.cmdDump.Text = "DUMPING (PLEASE WAIT)..."
+        Me.Invoke(Sub() Me.cmdDump.Enabled = False)
+        Me.Invoke(Sub() Me.gbxDumperOptions.Enabled = False)
+        Me.Invoke(Sub() Me.lbxPartition.Enabled = False)
+        Me.Invoke(Sub() Me.cmdDump.Text = "DUMPING (PLEASE WAIT)...")
         '
         '~~~ Part 1
         '
@@ -240,10 +237,10 @@ Public Class frm_ROMDumper
         Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Removing temp file..."))
         GlobalCommand(delCmd & tempDir & split(0) & Ext)
         Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping done..." & Environment.NewLine))
-        Me.cmdDump.Enabled = True
-        Me.gbxDumperOptions.Enabled = True
-        Me.lbxPartition.Enabled = True
-        Me.cmdDump.Text = "DUMP SELECTED PARTITION"
+        Me.Invoke(Sub() Me.cmdDump.Enabled = True)
+        Me.Invoke(Sub() Me.gbxDumperOptions.Enabled = True)
+        Me.Invoke(Sub() Me.lbxPartition.Enabled = True)
+        Me.Invoke(Sub() Me.cmdDump.Text = "DUMP SELECTED PARTITION")
         MsgBox("Dumping " & split(0) & Ext & " done", MsgBoxStyle.Information, "ROM Dumper")
     End Sub
     Private Sub GetRootStatus()
@@ -251,9 +248,9 @@ Public Class frm_ROMDumper
     End Sub
 
     Private Sub lbxPartition_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbxPartition.SelectedIndexChanged
-        ' Any selection other than the first entry clears the save path and disables Dump, so
-        ' Browse must run again for the new partition.
-        If Me.lbxPartition.SelectedIndex >= 1 Then
+        ' Any selection clears the save path and disables Dump, so Browse must run again for the
+        ' new partition.
+        If Me.lbxPartition.SelectedIndex >= 0 Then
             Me.txtPCPath.Text = Nothing
             Me.cmdDump.Enabled = False
         End If
@@ -297,7 +294,7 @@ Public Class frm_ROMDumper
     End Sub
 
     Private Sub frm_ROMDumper_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Lets the pool-thread routines update controls directly.
+        ' Lets StartDumping read controls directly from its pool thread.
         CheckForIllegalCrossThreadCalls = False
         ' The main form stays disabled until FormClosed re-enables it.
         fm.Enabled = False
@@ -306,8 +303,8 @@ Public Class frm_ROMDumper
         Me.gbxDumperOptions.Enabled = False
         Me.cmdDump.Enabled = False
         Dim f As New Action(AddressOf GetRootStatus)
-        ' Root check and listing run off the UI thread so the form can show meanwhile.
-        f.BeginInvoke(Nothing, Nothing)
+        ' Root check and listing are queued on the form's thread and run once Load returns.
+        Me.BeginInvoke(f)
     End Sub
 
     Private Sub tmrTime_Tick(sender As Object, e As EventArgs) Handles tmrTime.Tick

@@ -37,8 +37,10 @@ Public Class RomDumperTests
         Assert.IsTrue(WaitFor(Function() d.cbxStorage.SelectedIndex = 1 AndAlso d.tssTime.Text.StartsWith("[")))
         Dim pc As String = CopyDevice()
         Dim names = {"boot", "recovery"}, blocks = {"mmcblk0p20", "mmcblk0p21"}
-        For i As Integer = 0 To 1
+        For Each i In {1, 0}
             d.lbxPartition.SelectedIndex = i
+            Assert.AreEqual("", d.txtPCPath.Text)
+            Assert.IsFalse(d.cmdDump.Enabled)
             Dim target As String = IO.Path.Combine(pc, names(i) & ".img")
             d.txtPCPath.Text = target
             d.cmdDump.Enabled = True
@@ -51,10 +53,15 @@ Public Class RomDumperTests
     End Sub
 
     <Test>
-    Public Sub PhoneWithoutSuIsNotRooted()
-        Dim d = Open(CopyDevice("/system/xbin/su"))
-        Assert.IsTrue(WaitFor(Function() d.tssRootStatus.Text = "[NO]" AndAlso d.tssRootStatus.ForeColor = Color.Red))
-        Assert.IsFalse(d.gbxDumperOptions.Enabled)
-        Assert.IsFalse(d.cmdDump.Enabled)
+    Public Sub PhoneWithoutSuOrNoPhoneIsNotRooted()
+        For Each phone In {CopyDevice("/system/xbin/su"), "/nonexistent"}
+            Dim d = Open(phone)
+            Assert.IsTrue(WaitFor(Function() d.tssRootStatus.Text <> ""))
+            Assert.AreEqual("[NO]", d.tssRootStatus.Text)
+            Assert.AreEqual(Color.Red, d.tssRootStatus.ForeColor)
+            Assert.IsFalse(d.gbxDumperOptions.Enabled)
+            Assert.IsFalse(d.cmdDump.Enabled)
+            d.Close()
+        Next
     End Sub
 End Class
