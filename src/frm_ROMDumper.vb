@@ -194,10 +194,12 @@ Public Class frm_ROMDumper
         ' Deleting the old PC file first means a file at this path afterwards can only have come
         ' from this pull.
         If File.Exists(Me.txtPCPath.Text) Then File.Delete(txtPCPath.Text)
-        Me.Invoke(Sub() Me.cmdDump.Enabled = False)
-        Me.Invoke(Sub() Me.gbxDumperOptions.Enabled = False)
-        Me.Invoke(Sub() Me.lbxPartition.Enabled = False)
-        Me.Invoke(Sub() Me.cmdDump.Text = "DUMPING (PLEASE WAIT)...")
+        Me.Invoke(Sub()
+                      Me.cmdDump.Enabled = False
+                      Me.gbxDumperOptions.Enabled = False
+                      Me.lbxPartition.Enabled = False
+                      Me.cmdDump.Text = "DUMPING (PLEASE WAIT)..."
+                  End Sub)
         '
         '~~~ Part 1
         '
@@ -237,10 +239,12 @@ Public Class frm_ROMDumper
         Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Removing temp file..."))
         GlobalCommand(delCmd & tempDir & split(0) & Ext)
         Me.fm.Invoke(Sub() Me.fm.txt_Logs.AppendText(tssTime.Text & "Dumping done..." & Environment.NewLine))
-        Me.Invoke(Sub() Me.cmdDump.Enabled = True)
-        Me.Invoke(Sub() Me.gbxDumperOptions.Enabled = True)
-        Me.Invoke(Sub() Me.lbxPartition.Enabled = True)
-        Me.Invoke(Sub() Me.cmdDump.Text = "DUMP SELECTED PARTITION")
+        Me.Invoke(Sub()
+                      Me.cmdDump.Enabled = True
+                      Me.gbxDumperOptions.Enabled = True
+                      Me.lbxPartition.Enabled = True
+                      Me.cmdDump.Text = "DUMP SELECTED PARTITION"
+                  End Sub)
         MsgBox("Dumping " & split(0) & Ext & " done", MsgBoxStyle.Information, "ROM Dumper")
     End Sub
     Private Sub GetRootStatus()
