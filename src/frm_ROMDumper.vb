@@ -3,7 +3,6 @@ Imports System.IO
 Public Class frm_ROMDumper
     Dim fm As frm_Main = frm_Main
     Private Sub GlobalCommand(ByVal args As String)
-        Dim Arguments As String = args
         Dim line As String = Nothing
         Dim errorMessage As String = Nothing
         Dim lineCount As Integer = 0
@@ -12,13 +11,13 @@ Public Class frm_ROMDumper
         adb.StartInfo.UseShellExecute = False
         adb.StartInfo.FileName = "adb.exe"
         adb.StartInfo.Verb = "runas"
-        adb.StartInfo.Arguments = Arguments
+        adb.StartInfo.Arguments = args
         adb.StartInfo.RedirectStandardOutput = True
         adb.StartInfo.RedirectStandardInput = True
         adb.StartInfo.RedirectStandardError = True
         adb.Start()
         ' The arguments also go to stdin, and stdin is closed so adb sees end of input.
-        adb.StandardInput.WriteLine(Arguments)
+        adb.StandardInput.WriteLine(args)
         adb.StandardInput.Close()
         While Not adb.StandardOutput.EndOfStream
             line = adb.StandardOutput.ReadLine()
@@ -26,7 +25,6 @@ Public Class frm_ROMDumper
             fm.Invoke(Sub() fm.txt_Logs.AppendText(Me.tssTime.Text & line & Environment.NewLine))
             lineCount += 1
         End While
-        errorMessage = Nothing
         errorMessage = adb.StandardError.ReadToEnd()
         ' Stderr is read only after stdout reaches its end, and is logged even when empty.
         fm.Invoke(Sub() fm.txt_Logs.AppendText(errorMessage & Environment.NewLine))
@@ -203,10 +201,10 @@ Public Class frm_ROMDumper
         '
         '~~~ Part 1
         '
-        Dim Test As String = lbxPartition.SelectedItem.ToString
+        Dim PartitionEntry As String = lbxPartition.SelectedItem.ToString
         ' For an entry such as "boot -> /dev/block/mmcblk0p20", split(0) is "boot" (the name) and
         ' split(2) is "/dev/block/mmcblk0p20" (the block device).
-        Dim split = Test.Split(" ")
+        Dim split = PartitionEntry.Split(" ")
         Dim Cmd As String = "shell su -c dd if="
         Dim delCmd As String = "shell su -c rm -f "
         Dim [of] As String = " of="
@@ -262,11 +260,11 @@ Public Class frm_ROMDumper
 
     Private Sub cmdBrowse_Click(sender As Object, e As EventArgs) Handles cmdBrowse.Click
         ' Requires a selected partition; with none, SelectedItem is Nothing and this throws.
-        Dim Test As String = lbxPartition.SelectedItem.ToString
-        Dim split = Test.Split(" ")
+        Dim PartitionEntry As String = lbxPartition.SelectedItem.ToString
+        Dim split = PartitionEntry.Split(" ")
         Dim sfdlg As New SaveFileDialog
         sfdlg.Title = "Save Dumped Partition"
-        sfdlg.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
+        sfdlg.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         Select Case cbxConverted.SelectedIndex
             Case 0
                 sfdlg.Filter = "Image File (*.img)|*.img"
