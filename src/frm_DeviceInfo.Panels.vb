@@ -8,7 +8,7 @@ Partial Public Class frm_DeviceInfo
     ''' containing "name=". The grid is cleared first, so a second call lists each account once.
     ''' </summary>
     Public Sub AccInfo()
-        Dim argss As String = "shell dumpsys account | grep name="
+        Dim args As String = "shell dumpsys account | grep name="
         Dim get_info As New Process
         Dim Reader_Attach As New System.Windows.Forms.TextBox
         Try
@@ -17,12 +17,12 @@ Partial Public Class frm_DeviceInfo
             get_info.StartInfo.CreateNoWindow = True
             get_info.StartInfo.UseShellExecute = False
             get_info.StartInfo.FileName = "adb.exe"
-            get_info.StartInfo.Arguments = argss
+            get_info.StartInfo.Arguments = args
             get_info.StartInfo.RedirectStandardOutput = True
             get_info.StartInfo.RedirectStandardInput = True
             get_info.StartInfo.RedirectStandardError = True
             get_info.Start()
-            get_info.StandardInput.WriteLine(argss)
+            get_info.StandardInput.WriteLine(args)
             get_info.StandardInput.Close()
             Dim buffStr As String = Nothing
             Dim CountRaws As Integer = 0

@@ -1,5 +1,3 @@
-Imports MaterialSkin
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_DeviceInfo
     Inherits System.Windows.Forms.Form
